@@ -64,7 +64,8 @@ namespace Bdev.Net.Dns
 
     public static class Resolver
     {
-        // A name that does not exist gives no answers; a server that does not answer throws.
+        // A name that does not exist gives no answers; a server that does not answer, or answers
+        // with another error (refused, server failure), throws.
         public static Response Lookup(Request request, IPAddress dnsServer)
         {
             var options = new LookupClientOptions(new NameServer(dnsServer, 53))
@@ -79,6 +80,8 @@ namespace Bdev.Net.Dns
             foreach (Question q in request.Questions)
             {
                 IDnsQueryResponse result = client.Query(q.Domain, (QueryType)q.Type, (QueryClass)q.Class);
+                if (result.HasError && result.Header.ResponseCode != DnsHeaderResponseCode.NotExistentDomain)
+                    throw new DnsResponseException((DnsResponseCode)result.Header.ResponseCode, result.ErrorMessage);
                 answers.AddRange(result.Answers.Select(r => new Answer(r)));
             }
             return new Response(answers);
