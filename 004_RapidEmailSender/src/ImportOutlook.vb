@@ -173,6 +173,10 @@ Public Class ImportOutlook
         ButtonX1.Text = "Close"
     End Sub
 
+    Private Sub ImportOutlook_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         ' Set before closing so the worker loop and the completion handler both see the cancel.
         cancelflag = True
