@@ -7,7 +7,7 @@ Public Class Backup
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
 
         ' End stops the whole program at once, so any unsaved work is lost.
-        Process.Start(Application.StartupPath & "\BackupRestore.exe")
+        Process.Start(Application.StartupPath & "/BackupRestore.exe")
         End
 
     End Sub

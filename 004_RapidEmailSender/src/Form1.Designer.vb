@@ -20,6 +20,8 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.Bar1 = New DevComponents.DotNetBar.Bar()
+        Me.ButtonItem1 = New DevComponents.DotNetBar.ButtonItem()
         Me.GroupPanel1 = New DevComponents.DotNetBar.Controls.GroupPanel()
         Me.ButtonX1 = New DevComponents.DotNetBar.ButtonX()
         Me.ButtonX2 = New DevComponents.DotNetBar.ButtonX()
@@ -45,12 +47,28 @@ Partial Class Form1
         Me.CheckBoxX1 = New DevComponents.DotNetBar.Controls.CheckBoxX()
         Me.ButtonX11 = New DevComponents.DotNetBar.ButtonX()
         Me.ButtonX12 = New DevComponents.DotNetBar.ButtonX()
+        Me.ButtonX13 = New DevComponents.DotNetBar.ButtonX()
         Me.GroupPanel1.SuspendLayout()
         Me.GroupPanel2.SuspendLayout()
         CType(Me.DataGridViewX1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ListsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ListDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Bar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'Bar1
+        '
+        Me.Bar1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem1})
+        Me.Bar1.Name = "Bar1"
+        Me.Bar1.TabIndex = 3
+        Me.Bar1.Text = "Bar1"
+        '
+        'ButtonItem1
+        '
+        Me.ButtonItem1.Image = Global.RapidEmailSender.My.Resources.Resources.Home
+        Me.ButtonItem1.Name = "ButtonItem1"
+        Me.ButtonItem1.Text = "Main Window"
         '
         'GroupPanel1
         '
@@ -155,6 +173,7 @@ Partial Class Form1
         Me.GroupPanel2.Controls.Add(Me.CheckBoxX1)
         Me.GroupPanel2.Controls.Add(Me.ButtonX11)
         Me.GroupPanel2.Controls.Add(Me.ButtonX12)
+        Me.GroupPanel2.Controls.Add(Me.ButtonX13)
         Me.GroupPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupPanel2.Name = "GroupPanel2"
         Me.GroupPanel2.TabIndex = 2
@@ -162,6 +181,7 @@ Partial Class Form1
         '
         'DataGridViewX1
         '
+        Me.DataGridViewX1.AllowUserToAddRows = False
         Me.DataGridViewX1.AutoGenerateColumns = False
         Me.DataGridViewX1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameDataGridViewTextBoxColumn})
         Me.DataGridViewX1.DataSource = Me.ListsBindingSource
@@ -192,9 +212,9 @@ Partial Class Form1
         '
         'ButtonX10
         '
-        Me.ButtonX10.Location = New System.Drawing.Point(12, 270)
+        Me.ButtonX10.Location = New System.Drawing.Point(162, 270)
         Me.ButtonX10.Name = "ButtonX10"
-        Me.ButtonX10.Size = New System.Drawing.Size(300, 30)
+        Me.ButtonX10.Size = New System.Drawing.Size(150, 30)
         Me.ButtonX10.TabIndex = 1
         Me.ButtonX10.Text = "Save Lists"
         '
@@ -244,6 +264,14 @@ Partial Class Form1
         Me.ButtonX12.TabIndex = 5
         Me.ButtonX12.Text = "Back"
         '
+        'ButtonX13
+        '
+        Me.ButtonX13.Location = New System.Drawing.Point(12, 270)
+        Me.ButtonX13.Name = "ButtonX13"
+        Me.ButtonX13.Size = New System.Drawing.Size(140, 30)
+        Me.ButtonX13.TabIndex = 6
+        Me.ButtonX13.Text = "New List"
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -252,6 +280,7 @@ Partial Class Form1
         Me.Controls.Add(Me.GroupPanel1)
         Me.Controls.Add(Me.PanelScreen)
         Me.Controls.Add(Me.GroupPanel2)
+        Me.Controls.Add(Me.Bar1)
         Me.Name = "Form1"
         Me.Text = Global.RapidEmailSender.My.MySettings.Default.ProgramName
         Me.GroupPanel1.ResumeLayout(False)
@@ -259,9 +288,12 @@ Partial Class Form1
         CType(Me.DataGridViewX1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ListsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ListDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Bar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents GroupPanel1 As DevComponents.DotNetBar.Controls.GroupPanel
     Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX2 As DevComponents.DotNetBar.ButtonX
@@ -287,4 +319,5 @@ Partial Class Form1
     Friend WithEvents CheckBoxX1 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ButtonX12 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX13 As DevComponents.DotNetBar.ButtonX
 End Class

@@ -1,6 +1,6 @@
-' The main window. Each button opens its screen, a borderless form that fills the window until its
+' The main window. Its bar's Main Window item always leads back here. Each button opens its screen, a borderless form that fills the window until its
 ' "Back to Main Window" item calls showmain. showmanagelist shows the list manager: the lists are
-' edited in the grid (a new row adds, Delete removes, typing renames) and saved through the table
+' edited in the grid (New List adds a row, Delete removes, typing renames) and saved through the table
 ' adapter, and the chosen list can take contacts from Outlook; Back reopens the calling screen.
 Public Class Form1
     Dim managelistcaller As String
@@ -37,8 +37,8 @@ Public Class Form1
     Sub showmanagelist(ByVal caller As String)
         CloseScreen()
         managelistcaller = caller
-        ListsTableAdapter.Fill(ListDataSet.lists)
         ShowPanel(GroupPanel2)
+        ListsTableAdapter.Fill(ListDataSet.lists)
     End Sub
 
     ''' <summary>
@@ -57,6 +57,10 @@ Public Class Form1
         ListsBindingSource.EndEdit()
         ListsTableAdapter.Update(ListDataSet.lists)
         ListsTableAdapter.Fill(ListDataSet.lists)
+    End Sub
+
+    Private Sub ButtonX13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX13.Click
+        ListsBindingSource.AddNew()
     End Sub
 
     Private Sub ButtonX11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX11.Click
@@ -78,6 +82,10 @@ Public Class Form1
         Else
             OpenScreen(CallByName(My.Forms, managelistcaller, CallType.Get))
         End If
+    End Sub
+
+    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
+        showmain()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -3,7 +3,7 @@ Public Class Restore
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         ' Launches the utility from the startup folder, then End stops this process at once,
         ' closing the program as the label warns.
-        System.Diagnostics.Process.Start(Application.StartupPath & "\BackupRestore.exe")
+        System.Diagnostics.Process.Start(Application.StartupPath & "/BackupRestore.exe")
         End
     End Sub
 

@@ -357,6 +357,6 @@ namespace DevComponents.Editors
     public class ComboItem
     {
         public string Text { get; set; }
-        public override string ToString() => Text;
+        public override string ToString() => Text ?? "";
     }
 }
