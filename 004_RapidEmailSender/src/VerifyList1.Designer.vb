@@ -36,6 +36,7 @@ Partial Class VerifyList1
         '
         'ButtonX1
         '
+        Me.ButtonX1.Enabled = False
         Me.ButtonX1.Location = New System.Drawing.Point(297, 45)
         Me.ButtonX1.Name = "ButtonX1"
         Me.ButtonX1.Size = New System.Drawing.Size(75, 23)

@@ -1,13 +1,14 @@
 ' VerifyList's second step: checks each address of list listidtoget by the options ticked on the
 ' VerifyList screen that opened it (syntax, and a DNS MX query for the domain through the machine's
-' resolver), then disables or removes the invalid ones as its action box says.
+' resolver), then disables or removes the invalid ones as its action box says. Close is enabled
+' when the check is done.
 Imports DnsClient
 
 Public Class VerifyList1
     Public listidtoget As Integer
 
     Private Sub VerifyList1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Dim options As VerifyList = Me.Owner
+        Dim options As VerifyList = My.Forms.VerifyList
         Dim lookup As New LookupClient()
         Dim domains As New Dictionary(Of String, Boolean)
         Dim checkedcount As Integer = 0
@@ -44,6 +45,7 @@ Public Class VerifyList1
         Next
         AddressesTableAdapter1.Update(ListDataSet1.addresses)
         LabelX1.Text = checkedcount & " email addresses checked, " & invalidcount & " invalid."
+        ButtonX1.Enabled = True
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click

@@ -78,3 +78,26 @@ Module Ui
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ResData", file)
     End Function
 End Module
+
+Module HttpServer
+    ''' <summary>
+    ''' A local HTTP server that answers every request 200 OK, for InternetStatus's check through a
+    ''' proxy setting; returns its port.
+    ''' </summary>
+    Function StartHttpServer() As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim thread As New Threading.Thread(
+            Sub()
+                Do
+                    Using client = listener.AcceptTcpClient(), stream = client.GetStream()
+                        stream.Read(New Byte(8191) {}, 0, 8192)
+                        Dim answer As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Content-Length: 0" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                        stream.Write(answer, 0, answer.Length)
+                    End Using
+                Loop
+            End Sub) With {.IsBackground = True}
+        thread.Start()
+        Return CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+    End Function
+End Module
