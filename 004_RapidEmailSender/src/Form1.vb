@@ -21,11 +21,11 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Closing disposes the screen, so the next open makes a new one that loads fresh data.
+    ''' The screen is disposed, so the next open makes a new one that loads fresh data.
     ''' </summary>
     Private Sub CloseScreen()
         For Each screen As Form In PanelScreen.Controls.OfType(Of Form)().ToList()
-            screen.Close()
+            screen.Dispose()
         Next
     End Sub
 
