@@ -43,11 +43,16 @@ Public Class ListTests
 
     <Fact>
     Public Sub Export_WritesTheChosenAddressesOfTheList()
-        Dim id As Integer = AddList("Export", "a@example.com", True, True, "b@example.com", False, True, "c@example.com", True, False)
+        ' The first of two lists is shown when the screen opens; it is exported without being chosen.
+        Using connection = Database.Open(), command = connection.CreateCommand()
+            command.CommandText = "DELETE FROM lists; DELETE FROM addresses"
+            command.ExecuteNonQuery()
+        End Using
+        AddList("Export", "a@example.com", True, True, "b@example.com", False, True, "c@example.com", True, False)
+        AddList("Other")
         Dim main As Form1 = MainWindow()
         main.ButtonX3.PerformClick()
         Dim screen As Export = main.PanelScreen.Controls(0)
-        screen.ComboBoxEx1.SelectedValue = CLng(id)
         Dim file As String = Path.GetTempFileName()
         Dim export As Func(Of String()) =
             Function() Run(AddressOf screen.ButtonX1.PerformClick,

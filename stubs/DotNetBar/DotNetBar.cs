@@ -334,6 +334,13 @@ namespace DevComponents.DotNetBar.Controls
     {
         public eDotNetBarStyle Style { get; set; }
 
+        // As on .NET, the data source's current row is selected when the list is filled anew.
+        protected override void SetItemsCore(System.Collections.IList value)
+        {
+            base.SetItemsCore(value);
+            if (DataManager != null) SelectedIndex = DataManager.Position;
+        }
+
         protected override void OnDrawItem(DrawItemEventArgs e)
         {
             e.DrawBackground();
