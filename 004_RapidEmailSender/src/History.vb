@@ -3,8 +3,8 @@
 ' column, and open or copy files named after it. The two resend actions rewrite that row's .smtcc
 ' file and start SendMailConsole.exe beside the program with the file name. Delete removes the
 ' record through the table adapter and refills the grid, as Load and Refresh do. The recipients,
-' preview, log, delete and export handlers have empty Catch blocks, so with no row selected
-' SelectedRows(0) throws and the click does nothing visible.
+' preview, log, delete and export handlers show the error's message, so with no row selected
+' SelectedRows(0) throws and the click tells why it did nothing.
 Imports System.IO
 
 Public Class History
@@ -24,12 +24,12 @@ Public Class History
             Dim historyid As Integer
             ' Index 3 is the List column in the grid's column order. Its value is converted to
             ' Integer for HistoryAddress.mailid, and a value that will not convert throws into the
-            ' empty Catch.
+            ' Catch.
             historyid = DataGridViewX1.SelectedRows(0).Cells(3).Value
             HistoryAddress.mailid = historyid
             HistoryAddress.Show(Me)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -38,10 +38,10 @@ Public Class History
         Try
             Dim name As String = DataGridViewX1.SelectedRows(0).Cells(0).Value
             ' The shell opens the file with whatever program handles .log, so for ID 7 it opens
-            ' ResData\7.log. A missing file raises an exception that is swallowed.
+            ' ResData\7.log. A missing file raises an exception whose message is shown.
             Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\ResData\" + name + ".log")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -50,7 +50,7 @@ Public Class History
             Dim name As String = DataGridViewX1.SelectedRows(0).Cells(0).Value
             Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\ResData\" + name + ".html")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -69,7 +69,7 @@ Public Class History
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -99,7 +99,7 @@ Public Class History
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -122,7 +122,7 @@ Public Class History
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -171,9 +171,8 @@ Public Class History
                 Dim start As ProcessStartInfo = New ProcessStartInfo
                 Dim filer As String = name + ".smtcc"
                 Dim filetext As String = IO.File.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\ResData\" + filer)
-                ' Replacing SendNow with itself leaves the text unchanged, so a file that Send All
-                ' Unsent already rewrote still contains History.
-                filetext = filetext.Replace("SendNow", "SendNow")
+                ' A file that Send All Unsent rewrote for History is set back to SendNow.
+                filetext = filetext.Replace("History", "SendNow")
                 IO.File.WriteAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\ResData\" + filer, filetext)
                 start.FileName = Application.StartupPath + "\SendMailConsole.exe"
                 start.Arguments = filer

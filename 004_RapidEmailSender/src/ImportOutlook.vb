@@ -26,11 +26,11 @@ Public Class ImportOutlook
 
         If (worker.CancellationPending) Then
             e.Result = "Cancel"
+            Exit Sub
         End If
 
-        ' Any exception inside the loop, such as a folder item that is not a ContactItem, ends the
-        ' whole import with the error text, and rows already added are not saved because the
-        ' completion handler only saves on "done" or cancel.
+        ' Any exception inside the loop ends the whole import with the error text, and rows already
+        ' added are not saved because the completion handler only saves on "done" or cancel.
         Try
             Dim app As New Microsoft.Office.Interop.Outlook.Application
             Dim ns As [NameSpace] = app.Session
@@ -43,23 +43,25 @@ Public Class ImportOutlook
             ' Interop collections are 1-based, so the loop runs from 1 to Count inclusive.
             For i As Integer = 1 To itemcount
                 If cancelflag = True Then
-                    i = contacts.Count
+                    Exit For
                 End If
-                contact = contacts.Item(i)
-                ' The contact is packed as "email,first name,company", with the marker text
-                ' standing in for a blank field; importoutlookbackground splits this back on
-                ' commas.
+                ' A folder item that is not a contact, such as a distribution list, is passed over.
+                contact = TryCast(contacts.Item(i), Microsoft.Office.Interop.Outlook.ContactItem)
+                If contact Is Nothing Then Continue For
+                ' The contact is packed as "email<Tab>first name<Tab>company", with the marker text
+                ' standing in for a blank field; importoutlookbackground splits this back on tabs,
+                ' so a comma in a name stays in its field.
                 Dim data = String.Empty
                 data = contact.Email1Address
                 If contact.FirstName <> String.Empty Then
-                    data &= "," + contact.FirstName
+                    data &= vbTab + contact.FirstName
                 Else
-                    data &= ",Cant retrieve"
+                    data &= vbTab + "Cant retrieve"
                 End If
                 If contact.CompanyName <> String.Empty Then
-                    data &= "," + contact.CompanyName
+                    data &= vbTab + contact.CompanyName
                 Else
-                    data &= ",Cant retrieve"
+                    data &= vbTab + "Cant retrieve"
                 End If
 
                 ' Invoke blocks until the UI thread has handled this contact, so the dataset and
@@ -81,7 +83,7 @@ Public Class ImportOutlook
     End Sub
     Private Delegate Sub importoutlookDelegate(ByVal Message As String)
     Public Sub importoutlookbackground(ByVal message As String)
-        Dim tmparray() As String = message.Split(","c)
+        Dim tmparray() As String = message.Split(ControlChars.Tab)
         Select Case userchoice1
             Case 1 'only add listid
                 Dim status As Integer = 0
@@ -167,7 +169,8 @@ Public Class ImportOutlook
         Else
             ' On cancel, the rows staged before the loop stopped are still saved.
             Dim itemcount As Integer = AddressesTableAdapter1.Update(ListDataSet1.addresses)
-            LabelX2.Text = MsgBox("Operation cancelled. " & itemcount & " contacts has been imported.")
+            LabelX2.Text = "Operation cancelled. " & itemcount & " contacts has been imported."
+            MsgBox(LabelX2.Text)
         End If
         LabelX3.Text = "Importing from Outlook (100% done)."
         ButtonX1.Text = "Close"

@@ -13,16 +13,19 @@ Public Class VerifyList
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         Try
+            If (DataGridViewX1.SelectedRows.Count = 0) Then
+                MsgBox("Select a list first and then try again.")
+                Exit Sub
+            End If
             If checkinet.IsConnectionAvailable() = True Then
-                ' Cells(0) is the listID column. An empty grid makes Item(0) throw, which lands in
-                ' the Catch.
+                ' Cells(0) is the listID column.
                 VerifyList1.listidtoget = CInt(DataGridViewX1.SelectedRows.Item(0).Cells(0).Value)
                 VerifyList1.ShowDialog(Me)
             Else
                 MsgBox("Your internet connection is not available. If you are getting this message while connected to the internet then contact our support team.")
             End If
-        Catch
-            MsgBox("Your internet connection is not available. If you are getting this message while connected to the internet then contact our support team.")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub

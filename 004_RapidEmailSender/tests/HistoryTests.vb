@@ -44,8 +44,8 @@ Public Class HistoryTests
     End Sub
 
     ''' <summary>
-    ''' Send All Unsent rewrites the job for History and Send From Begining leaves it as it is; both
-    ''' start the sending program, whose log then tells the mode.
+    ''' Send All Unsent rewrites the job for History and Send From Begining rewrites it back for
+    ''' SendNow; both start the sending program, whose log then tells the mode.
     ''' </summary>
     <Fact>
     Public Sub History_Resend_StartsTheSender_AndTheLogGetsTheMode()
@@ -53,7 +53,7 @@ Public Class HistoryTests
             {"History", Function(screen) screen.ButtonItem10}, {"SendNow", Function(screen) screen.ButtonItem11}}
         For Each resend In buttons
             Dim id As Integer = AddHistory(AddList("Resend " & resend.Key))
-            File.WriteAllText(ResData(id & ".smtcc"), "Mode=SendNow")
+            File.WriteAllText(ResData(id & ".smtcc"), "Mode=" & If(resend.Key = "History", "SendNow", "History"))
             Assert.Empty(Run(AddressOf resend.Value(OpenHistory(id)).PerformClick))
             Assert.Equal("Mode=" & resend.Key, File.ReadAllText(ResData(id & ".smtcc")))
             For i As Integer = 1 To 300

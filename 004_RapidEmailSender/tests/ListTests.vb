@@ -27,11 +27,13 @@ Public Class ListTests
     Public Sub ImportOutlook_AddsContacts_UpdatesDuplicates_AndDeletes()
         Dim id As Integer = AddList("Import")
         Dim contacts As String = Path.GetTempFileName()
-        File.WriteAllLines(contacts, {"ann@example.com,Ann,Acme", "bob@example.com,,"})
+        ' A comma stays within its field, and a distribution list among the contacts is passed over.
+        File.WriteAllLines(contacts, {"ann@example.com,Ann,Acme, Inc", "List:Team", "bob@example.com,,"})
         Environment.SetEnvironmentVariable("OUTLOOK_CONTACTS_FILE", contacts)
         Assert.Equal("2 contacts has been imported from outlook.", Import(id, 0, True))
         Assert.Equal({"ann@example.com", "bob@example.com"}, Emails(id, " AND active = True"))
         Assert.Equal({"bob@example.com"}, Emails(id, " AND name = 'bob' AND Company IS NULL"))
+        Assert.Equal({"ann@example.com"}, Emails(id, " AND name = 'Ann' AND Company = 'Acme, Inc'"))
         ' Duplicates are not added again; as unconfirmed they are marked inactive.
         Assert.Equal("0 contacts has been imported from outlook.", Import(id, 2, True))
         Assert.Equal({"ann@example.com", "bob@example.com"}, Emails(id, " AND active = False"))
@@ -102,9 +104,9 @@ Public Class ListTests
         screen.ComboBoxEx1.SelectedIndex = 0
         Assert.Equal("1 email addresses checked, 1 invalid.", verify(other))
         Assert.Equal({"ann@example.invalid"}, Emails(other, " AND enabled = False"))
-        ' No list chosen: the code's own message.
+        ' No list chosen: the user is told so, not that the internet is down.
         screen.DataGridViewX1.ClearSelection()
-        Assert.Equal({"Your internet connection is not available. If you are getting this message while connected to the internet then contact our support team."}, Run(AddressOf screen.ButtonX2.PerformClick))
+        Assert.Equal({"Select a list first and then try again."}, Run(AddressOf screen.ButtonX2.PerformClick))
     End Sub
 
     ''' <summary>

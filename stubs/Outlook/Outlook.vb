@@ -1,8 +1,8 @@
 ' Stand-in for the Outlook interop assembly (Outlook itself cannot be had here), with only the
 ' members that ImportOutlook calls. The contacts folder is read from the plain text file named by
 ' the OUTLOOK_CONTACTS_FILE environment variable, one contact a line as "email,first name,company";
-' blank fields stay empty strings. Without that file, New Application fails as it does when Outlook
-' is not installed.
+' blank fields stay empty strings; a line "List:name" is a distribution list. Without that file,
+' New Application fails as it does when Outlook is not installed.
 Namespace Microsoft.Office.Interop.Outlook
 
     Public Enum OlDefaultFolders
@@ -47,11 +47,15 @@ Namespace Microsoft.Office.Interop.Outlook
     End Class
 
     Public Class Items
-        Private ReadOnly contacts As New List(Of ContactItem)
+        Private ReadOnly contacts As New List(Of Object)
 
         Friend Sub New(ByVal contactsFile As String)
             For Each line As String In File.ReadAllLines(contactsFile)
                 If line.Trim() = String.Empty Then Continue For
+                If line.StartsWith("List:") Then
+                    contacts.Add(New DistListItem)
+                    Continue For
+                End If
                 Dim fields() As String = line.Split(New Char() {","c}, 3)
                 Dim contact As New ContactItem
                 contact.Email1Address = fields(0)
@@ -68,9 +72,12 @@ Namespace Microsoft.Office.Interop.Outlook
         End Property
 
         ' Interop collections are 1-based.
-        Public Function Item(ByVal index As Integer) As ContactItem
+        Public Function Item(ByVal index As Integer) As Object
             Return contacts(index - 1)
         End Function
+    End Class
+
+    Public Class DistListItem
     End Class
 
     Public Class ContactItem
