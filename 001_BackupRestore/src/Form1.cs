@@ -273,6 +273,7 @@ public class Form1 : Office2007Form
                     TextBoxX3.Clear();
                     TextBoxX4.Clear();
                 }
+                zip.CloseZip();
             }
         }
     }

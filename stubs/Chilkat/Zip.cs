@@ -86,6 +86,8 @@ namespace Chilkat
             }
         }
 
+        public void CloseZip() => archive.Dispose();
+
         private bool Unlocked()
         {
             if (!unlocked) LastErrorText = LockedText;
