@@ -70,11 +70,11 @@ namespace IPSpamChecker
         }
 
         /// <summary>
-        /// Error is passed by value, so the exception assigned here never reaches the caller; only
-        /// the ERR result does.
+        /// On ERR, Error holds the exception that the lookup threw; otherwise it is null.
         /// </summary>
-        public static CheckResult CheckForSpam(IPAddress dnsServer, IPAddress IpAddress, string SpamDatabase, Exception Error)
+        public static CheckResult CheckForSpam(IPAddress dnsServer, IPAddress IpAddress, string SpamDatabase, out Exception Error)
         {
+            Error = null;
             try
             {                
                 return DnsCheckHelper.SpamCheck(dnsServer, IpAddress, SpamDatabase);
