@@ -1,5 +1,4 @@
 using System;
-using System.Collections.Generic;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
@@ -11,9 +10,6 @@ using DevComponents.DotNetBar;
 using DevComponents.DotNetBar.Controls;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using static BackupRestore.Form1;
-using Button = DevComponents.DotNetBar.ButtonX;
-using Control = System.Windows.Forms.Control;
 
 namespace BackupRestore;
 
@@ -73,7 +69,7 @@ public class Form1 : Office2007Form
 
     [AccessedThroughProperty("ButtonX2")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private Button _ButtonX2;
+    private ButtonX _ButtonX2;
 
     [AccessedThroughProperty("SaveFileDialog1")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
@@ -105,11 +101,11 @@ public class Form1 : Office2007Form
 
     [AccessedThroughProperty("ButtonX3")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private Button _ButtonX3;
+    private ButtonX _ButtonX3;
 
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
     [AccessedThroughProperty("ButtonX4")]
-    private Button _ButtonX4;
+    private ButtonX _ButtonX4;
 
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
     [AccessedThroughProperty("TextBoxX4")]
@@ -117,11 +113,11 @@ public class Form1 : Office2007Form
 
     [AccessedThroughProperty("ButtonX6")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private Button _ButtonX6;
+    private ButtonX _ButtonX6;
 
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
     [AccessedThroughProperty("ButtonX5")]
-    private Button _ButtonX5;
+    private ButtonX _ButtonX5;
 
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
     [AccessedThroughProperty("LabelX1")]
@@ -129,7 +125,7 @@ public class Form1 : Office2007Form
 
     [AccessedThroughProperty("ButtonX1")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private Button _ButtonX1;
+    private ButtonX _ButtonX1;
 
     [AccessedThroughProperty("TextBoxX1")]
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
@@ -151,22 +147,21 @@ public class Form1 : Office2007Form
     /// </summary>
     private void ButtonX2_Click(object sender, EventArgs e)
     {
-        if (Operators.CompareString(Strings.Trim(TextBoxX2.Text), "", false) == 0)
+        if (Strings.Trim(TextBoxX2.Text) == "")
         {
-            Interaction.MsgBox((object)"Please enter a valid password and then try again.");
+            Interaction.MsgBox("Please enter a valid password and then try again.");
             TextBoxX2.Focus();
         }
         else
         {
             // TextBoxX1 is read-only, so the only way to fill it is the Browse button. An empty
             // box means no save location was chosen.
-            if (Operators.CompareString(TextBoxX1.Text, "", false) == 0)
+            if (TextBoxX1.Text == "")
             {
-                Interaction.MsgBox((object)"Please select a location first.");
+                Interaction.MsgBox("Please select a location first.");
             }
             else
             {
-                var text = TextBoxX1.Text;
                 var zip = new Zip();
                 // The return value of the unlock call is not checked. Any effect of a failed
                 // unlock only shows up later, through the AppendFiles, WriteZipAndClose or OpenZip
@@ -174,7 +169,7 @@ public class Form1 : Office2007Form
                 zip.UnlockComponent("CHILKAT_UNLOCK_CODE");
                 // NewZip only sets up the archive and its target path. Nothing is written to disk
                 // until WriteZipAndClose succeeds, so an early failure leaves no partial file.
-                zip.NewZip(text);
+                zip.NewZip(TextBoxX1.Text);
                 zip.PasswordProtect = true;
                 zip.SetPassword(TextBoxX2.Text);
                 // AppendFromDir is the base that entry names are made relative to. An entry stores
@@ -183,25 +178,23 @@ public class Form1 : Office2007Form
                 zip.AppendFromDir = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\\ResData\\";
                 // The "*" pattern with recursion on picks up every file in every subfolder. A
                 // false return means the append failed, and LastErrorText holds Chilkat's reason.
-                var flag = zip.AppendFiles("*", true);
-                if (!flag)
+                if (!zip.AppendFiles("*", true))
                 {
-                    Interaction.MsgBox((object)zip.LastErrorText);
+                    Interaction.MsgBox(zip.LastErrorText);
                 }
                 else
                 {
                     // The password and location fields are cleared only on success. After any
                     // failure the user can retry without typing them again.
-                    flag = zip.WriteZipAndClose();
-                    if (flag)
+                    if (zip.WriteZipAndClose())
                     {
-                        Interaction.MsgBox((object)"Backup successful.");
+                        Interaction.MsgBox("Backup successful.");
                         TextBoxX1.Clear();
                         TextBoxX2.Clear();
                     }
                     else
                     {
-                        Interaction.MsgBox((object)zip.LastErrorText);
+                        Interaction.MsgBox(zip.LastErrorText);
                     }
                 }
             }
@@ -217,8 +210,7 @@ public class Form1 : Office2007Form
         // The filter matches the .rbak extension used by the save dialog, so files made by Backup
         // show up here.
         OpenFileDialog1.Filter = "Welrinix Backup (*.rbak)|*.rbak";
-        var dialogResult = OpenFileDialog1.ShowDialog();
-        if (dialogResult == DialogResult.Cancel)
+        if (OpenFileDialog1.ShowDialog() == DialogResult.Cancel)
         {
             return;
         }
@@ -232,14 +224,14 @@ public class Form1 : Office2007Form
     /// </summary>
     private void ButtonX3_Click(object sender, EventArgs e)
     {
-        if (Operators.CompareString(TextBoxX3.Text, "", false) == 0)
+        if (TextBoxX3.Text == "")
         {
-            Interaction.MsgBox((object)"Please enter a password and then try again.");
+            Interaction.MsgBox("Please enter a password and then try again.");
             TextBoxX3.Focus();
         }
         else if (!File.Exists(TextBoxX4.Text))
         {
-            Interaction.MsgBox((object)"Please select your backup file path and then try again.");
+            Interaction.MsgBox("Please select your backup file path and then try again.");
         }
         else
         {
@@ -251,25 +243,23 @@ public class Form1 : Office2007Form
             zip.SetPassword(TextBoxX3.Text);
             // Every OpenZip failure leads to the wrong-password message, including a damaged or
             // non-zip file.
-            var flag = zip.OpenZip(TextBoxX4.Text);
-            if (!flag)
+            if (!zip.OpenZip(TextBoxX4.Text))
             {
-                Interaction.MsgBox((object)"Your given password is not correct. Please check your password and then try again.");
+                Interaction.MsgBox("Your given password is not correct. Please check your password and then try again.");
             }
             else
             {
                 // Unzip returns the number of files extracted, or -1 on failure. An archive with
                 // no entries returns 0 and still reports success. Because running programs may
                 // hold files in this folder open, the Restore tab advises closing them first.
-                var num = zip.Unzip(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\\ResData");
-                if (num == -1)
+                if (zip.Unzip(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\\ResData") == -1)
                 {
-                    Interaction.MsgBox((object)zip.LastErrorText);
+                    Interaction.MsgBox(zip.LastErrorText);
                 }
                 else
                 {
                     // As with backup, the inputs are cleared only after a successful restore.
-                    Interaction.MsgBox((object)"Successfully restored.");
+                    Interaction.MsgBox("Successfully restored.");
                     TextBoxX3.Clear();
                     TextBoxX4.Clear();
                 }
@@ -305,8 +295,7 @@ public class Form1 : Office2007Form
     {
         // The filter fixes the extension to .rbak, which the restore dialog filters on.
         SaveFileDialog1.Filter = "RES Backup (*.rbak)|*.rbak";
-        var dialogResult = SaveFileDialog1.ShowDialog();
-        if (dialogResult == DialogResult.Cancel)
+        if (SaveFileDialog1.ShowDialog() == DialogResult.Cancel)
         {
             return;
         }
@@ -338,24 +327,24 @@ public class Form1 : Office2007Form
         Bar1 = new Bar();
         SuperTabControl1 = new SuperTabControl();
         SuperTabControlPanel1 = new SuperTabControlPanel();
-        ButtonX1 = new Button();
+        ButtonX1 = new ButtonX();
         TextBoxX1 = new TextBoxX();
         LabelX5 = new LabelX();
         TextBoxX2 = new TextBoxX();
         LabelX2 = new LabelX();
-        ButtonX2 = new Button();
+        ButtonX2 = new ButtonX();
         SuperTabItem1 = new SuperTabItem();
         SuperTabControlPanel3 = new SuperTabControlPanel();
-        ButtonX6 = new Button();
-        ButtonX5 = new Button();
+        ButtonX6 = new ButtonX();
+        ButtonX5 = new ButtonX();
         SuperTabItem3 = new SuperTabItem();
         SuperTabControlPanel2 = new SuperTabControlPanel();
         LabelX1 = new LabelX();
         TextBoxX3 = new TextBoxX();
         LabelX3 = new LabelX();
         LabelX4 = new LabelX();
-        ButtonX3 = new Button();
-        ButtonX4 = new Button();
+        ButtonX3 = new ButtonX();
+        ButtonX4 = new ButtonX();
         TextBoxX4 = new TextBoxX();
         SuperTabItem2 = new SuperTabItem();
         FolderBrowserDialog1 = new FolderBrowserDialog();
@@ -723,7 +712,7 @@ public class Form1 : Office2007Form
     /// never fires twice or on a discarded button. The other button properties follow the same
     /// pattern.
     /// </summary>
-    internal virtual Button ButtonX2
+    internal virtual ButtonX ButtonX2
     {
         get => _ButtonX2;
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -792,7 +781,7 @@ public class Form1 : Office2007Form
         set => _LabelX4 = value;
     }
 
-    internal virtual Button ButtonX3
+    internal virtual ButtonX ButtonX3
     {
         get => _ButtonX3;
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -812,7 +801,7 @@ public class Form1 : Office2007Form
         }
     }
 
-    internal virtual Button ButtonX4
+    internal virtual ButtonX ButtonX4
     {
         get => _ButtonX4;
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -839,7 +828,7 @@ public class Form1 : Office2007Form
         set => _TextBoxX4 = value;
     }
 
-    internal virtual Button ButtonX6
+    internal virtual ButtonX ButtonX6
     {
         get => _ButtonX6;
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -859,7 +848,7 @@ public class Form1 : Office2007Form
         }
     }
 
-    internal virtual Button ButtonX5
+    internal virtual ButtonX ButtonX5
     {
         get => _ButtonX5;
         [MethodImpl(MethodImplOptions.Synchronized)]
@@ -886,7 +875,7 @@ public class Form1 : Office2007Form
         set => _LabelX1 = value;
     }
 
-    internal virtual Button ButtonX1
+    internal virtual ButtonX ButtonX1
     {
         get => _ButtonX1;
         [MethodImpl(MethodImplOptions.Synchronized)]
