@@ -15,7 +15,7 @@ namespace IPSpamChecker
 
     public class IPSpamChecker
     {
-        private const string defautBlackListDatabase = "<?xml version=\"1.0\" encoding=\"utf-8\" ?>\n\r <BLQueries><Query Description =\"Spamcop\" value=\".bl.spamcop.net\" /><Query Description=\"Sorbs Net\" value=\".dnsbl.sorbs.net\" /><Query Description=\"NjaBL\" value=\".combined.njabl.org\" /><Query Description=\"Surriel\" value=\".psbl.surriel.com\" /><Query Description=\"TqmCube\" value=\".dnsbl.tqmcube.com\" /></BLQueries>";
+        private const string defaultBlackListDatabase = "<?xml version=\"1.0\" encoding=\"utf-8\" ?>\n\r <BLQueries><Query Description =\"Spamcop\" value=\".bl.spamcop.net\" /><Query Description=\"Sorbs Net\" value=\".dnsbl.sorbs.net\" /><Query Description=\"NjaBL\" value=\".combined.njabl.org\" /><Query Description=\"Surriel\" value=\".psbl.surriel.com\" /><Query Description=\"TqmCube\" value=\".dnsbl.tqmcube.com\" /></BLQueries>";
         private IPAddress m_DnsServerAddress;
         private DataSet m_dsBlackListDatabases = new DataSet();
         private Exception m_LastError;
@@ -31,7 +31,7 @@ namespace IPSpamChecker
             m_DnsServerAddress = dnsServer;
             // The built-in zones are parsed as XML into a table named "Query" with a "value"
             // column holding each zone suffix.
-            System.IO.StringReader stringReader = new StringReader(defautBlackListDatabase);
+            System.IO.StringReader stringReader = new StringReader(defaultBlackListDatabase);
             m_dsBlackListDatabases.ReadXml(stringReader);
         }
 
