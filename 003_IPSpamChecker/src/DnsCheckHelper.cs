@@ -12,7 +12,7 @@ namespace IPSpamChecker
     {
         public static Response Query(IPAddress dnsServer, String domain, DnsType type)
         {
-            // Create a new DNS request and add a querstion to it
+            // Create a new DNS request and add a question to it
             Request request = new Request();
             request.AddQuestion(new Question(domain, type, DnsClass.IN));
             // Use the Resolver to get a result from the given dns server.
